@@ -1,6 +1,180 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        MyBase.New()
+
+        'Chiamata richiesta da Progettazione Windows Form.
+        InitializeComponent()
+
+    End Sub
+
+    'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Richiesto da Progettazione Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents CtlBall1 As CtlBallLib.CtlBall
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents NumDisp As System.Windows.Forms.Label
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents CtlBall2 As CtlBallLib.CtlBall
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents SpegniRosso As System.Windows.Forms.RadioButton
+    Friend WithEvents AccendiRosson5 As System.Windows.Forms.RadioButton
+    Friend WithEvents Pictavolozza As System.Windows.Forms.PictureBox
+    Friend WithEvents RedBall As CtlBallLib.CtlBall
+    Friend WithEvents redLbl As System.Windows.Forms.Label
+    Friend WithEvents greenLbl As System.Windows.Forms.Label
+    Friend WithEvents GreenBall As CtlBallLib.CtlBall
+    Friend WithEvents BlueBall As CtlBallLib.CtlBall
+    Friend WithEvents blueLbl As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents SpegniVerde As System.Windows.Forms.RadioButton
+    Friend WithEvents AccendiVerde As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents SpegniBlu As System.Windows.Forms.RadioButton
+    Friend WithEvents AccendiBlu As System.Windows.Forms.RadioButton
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Prontuario As System.Windows.Forms.Label
+    Friend WithEvents Display As System.Windows.Forms.Label
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents CharAsci As System.Windows.Forms.Label
+    Friend WithEvents CtlBall3 As CtlBallLib.CtlBall
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Prop_1 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents StraightLine7 As LineControls.Microsoft.Samples.StraightLine
+    Friend WithEvents StraightLine4 As LineControls.Microsoft.Samples.StraightLine
+    Friend WithEvents Spento1 As System.Windows.Forms.PictureBox
+    Friend WithEvents StraightLine2 As LineControls.Microsoft.Samples.StraightLine
+    Friend WithEvents CurvedLine1 As LineControls.Microsoft.Samples.CurvedLine
+    Friend WithEvents StraightLine1 As LineControls.Microsoft.Samples.StraightLine
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents StraightLine3 As LineControls.Microsoft.Samples.StraightLine
+    Friend WithEvents Spento2 As System.Windows.Forms.PictureBox
+    Friend WithEvents StraightLine5 As LineControls.Microsoft.Samples.StraightLine
+    Friend WithEvents CurvedLine2 As LineControls.Microsoft.Samples.CurvedLine
+    Friend WithEvents CurvedLine3 As LineControls.Microsoft.Samples.CurvedLine
+    Friend WithEvents StraightLine8 As LineControls.Microsoft.Samples.StraightLine
+    Friend WithEvents CurvedLine4 As LineControls.Microsoft.Samples.CurvedLine
+    Friend WithEvents StraightLine9 As LineControls.Microsoft.Samples.StraightLine
+    Friend WithEvents CurvedLine5 As LineControls.Microsoft.Samples.CurvedLine
+    Friend WithEvents Acceso2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Acceso1 As System.Windows.Forms.PictureBox
+    Friend WithEvents StraightLine6 As LineControls.Microsoft.Samples.StraightLine
+    Friend WithEvents Prop_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Conclusione As System.Windows.Forms.TextBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents StraightLine14 As LineControls.Microsoft.Samples.StraightLine
+    Friend WithEvents StraightLine10 As LineControls.Microsoft.Samples.StraightLine
+    Friend WithEvents Spento3 As System.Windows.Forms.PictureBox
+    Friend WithEvents StraightLine13 As LineControls.Microsoft.Samples.StraightLine
+    Friend WithEvents CurvedLine6 As LineControls.Microsoft.Samples.CurvedLine
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Spento4 As System.Windows.Forms.PictureBox
+    Friend WithEvents StraightLine17 As LineControls.Microsoft.Samples.StraightLine
+    Friend WithEvents CurvedLine8 As LineControls.Microsoft.Samples.CurvedLine
+    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
+    Friend WithEvents Acceso4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Acceso3 As System.Windows.Forms.PictureBox
+    Friend WithEvents CurvedLine9 As LineControls.Microsoft.Samples.CurvedLine
+    Friend WithEvents CurvedLine10 As LineControls.Microsoft.Samples.CurvedLine
+    Friend WithEvents StraightLine18 As LineControls.Microsoft.Samples.StraightLine
+    Friend WithEvents CurvedLine7 As LineControls.Microsoft.Samples.CurvedLine
+    Friend WithEvents StraightLine11 As LineControls.Microsoft.Samples.StraightLine
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TextCognome As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TextNome As System.Windows.Forms.TextBox
+    Friend WithEvents Spelonca As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents PicLevel As System.Windows.Forms.PictureBox
+    Friend WithEvents mouse As System.Windows.Forms.PictureBox
+    Friend WithEvents cabinet As System.Windows.Forms.PictureBox
+    Friend WithEvents monitor As System.Windows.Forms.PictureBox
+    Friend WithEvents tastiera As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
+    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem4 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem5 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem8 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem9 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem10 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem6 As System.Windows.Forms.MenuItem
 
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()

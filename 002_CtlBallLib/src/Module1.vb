@@ -1,4 +1,4 @@
-Module Module1
+Public Module Module1
     ''' <summary>
     ''' Nome starts as "Anonimo"; Cognome stays Nothing and Maschio False until assigned.
     ''' </summary>
