@@ -1870,4 +1870,105 @@ Partial Public Class Form1
 
     End Sub
 
+    'Stato degli interruttori dei circuiti: 1 e 2 per l'OR, 3 e 4 per l'AND.
+    Private interruttore(4) As Boolean
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Prontuario.Text = ""
+        For codice As Integer = Asc("a") To Asc("z")
+            Prontuario.Text &= Chr(codice) & " = " & codice & vbCrLf
+        Next
+        Circuiti()
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If TextBox3.Text <> "" Then Nome = TextBox3.Text
+        Cognome = TextBox2.Text
+        Maschio = RadioButton4.Checked
+        Label7.Text = ComboBox1.Text
+        Panel5.Visible = False
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        NumDisp.Text = CtlBall1.NumByte
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        ' 256 and -1 light nothing, as any number outside 0 to 255, and fit DaiByte's Short.
+        CtlBall2.DaiByte(Math.Max(-1, Math.Min(Val(TextBox1.Text), 256)))
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        redLbl.Text = RedBall.NumByte
+        greenLbl.Text = GreenBall.NumByte
+        blueLbl.Text = BlueBall.NumByte
+        Pictavolozza.BackColor = Color.FromArgb(IIf(SpegniRosso.Checked, 0, RedBall.NumByte), IIf(SpegniVerde.Checked, 0, GreenBall.NumByte), IIf(SpegniBlu.Checked, 0, BlueBall.NumByte))
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        CharAsci.Text = Chr(CtlBall3.NumByte)
+        ' Display lies under PictureBox6 and Prontuario until it is brought to the front.
+        Display.Visible = True
+        Display.BringToFront()
+        Display.Text &= CharAsci.Text
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        If Display.Text <> "" Then Display.Text = Display.Text.Substring(0, Display.Text.Length - 1)
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        Display.Text = ""
+    End Sub
+
+    ' Either picture of a pair turns its switch on or off, as CtlBall toggles a lamp.
+    Private Sub Interruttore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Spento1.Click, Acceso1.Click, Spento2.Click, Acceso2.Click, Spento3.Click, Acceso3.Click, Spento4.Click, Acceso4.Click
+        Dim n As Integer = sender.Name.Substring(6)
+        interruttore(n) = Not interruttore(n)
+        Circuiti()
+    End Sub
+
+    ' The OR lamp is lit while switch 1 or 2 is on, the AND lamp while 3 and 4 both are.
+    Private Sub Circuiti()
+        Dim spenti As PictureBox() = {Nothing, Spento1, Spento2, Spento3, Spento4}
+        Dim accesi As PictureBox() = {Nothing, Acceso1, Acceso2, Acceso3, Acceso4}
+        For n As Integer = 1 To 4
+            spenti(n).Visible = Not interruttore(n)
+            accesi(n).Visible = interruttore(n)
+        Next
+        PictureBox4.Visible = interruttore(1) Or interruttore(2)
+        PictureBox3.Visible = Not (interruttore(1) Or interruttore(2))
+        PictureBox10.Visible = interruttore(3) And interruttore(4)
+        PictureBox9.Visible = Not (interruttore(3) And interruttore(4))
+    End Sub
+
+    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+        TextBox3.Text = ""
+        TextBox2.Text = ""
+        Panel5.Visible = True
+        TabControl1.SelectedIndex = 0
+    End Sub
+
+    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+        Me.Close()
+    End Sub
+
+    Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click
+        Dim diploma As New diploma
+        diploma.Show()
+    End Sub
+
+    Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
+        Dim albo As New albo
+        albo.Show()
+    End Sub
+
+    Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
+        MessageBox.Show(System.IO.File.ReadAllText("leggimi.txt"), Me.Text)
+    End Sub
+
+    Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
+        MessageBox.Show(Me.Text & " " & Application.ProductVersion, Me.Text)
+    End Sub
+
 End Class
