@@ -40,7 +40,7 @@ Public Class diploma
 
         ' The path is relative to the current working directory. FromFile throws if the image is
         ' missing.
-        e.Graphics.DrawImage(System.Drawing.Image.FromFile("images\peedy.jpg"), New Rectangle(850, 60, 171, 138))
+        e.Graphics.DrawImage(System.Drawing.Image.FromFile("images/peedy.jpg"), New Rectangle(850, 60, 171, 138))
         Dim TextBrush As Brush = Brushes.Red
         Dim TextBrush1 As Brush = Brushes.Aqua
         Dim TextFont As New Font("Garamond", 48, FontStyle.Regular)
@@ -113,6 +113,12 @@ Public Class diploma
         ' The PrintPage layout and the swap above rely on landscape. It is set here, so it applies
         ' to both the preview and the print.
         pdoc.DefaultPageSettings.Landscape = True
+
+        ' The player enters the albo once, as the line 'Nome Cognome'.
+        Dim giocatore As String = Nome & " " & Cognome
+        If Not System.IO.File.Exists(FileName) OrElse Array.IndexOf(System.IO.File.ReadAllLines(FileName), giocatore) < 0 Then
+            System.IO.File.AppendAllLines(FileName, {giocatore})
+        End If
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
@@ -132,6 +138,8 @@ Public Class diploma
         Dim PD As New PrintDialog()
         PD.Document = pdoc
         If PD.ShowDialog() = DialogResult.OK Then
+            ' A preview leaves pdoc with its own controller, which prints nothing.
+            pdoc.PrintController = New System.Drawing.Printing.StandardPrintController
             pdoc.Print()
         End If
     End Sub
