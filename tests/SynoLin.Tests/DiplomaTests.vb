@@ -50,7 +50,7 @@ Public Class DiplomaTests
         Using cartella As New CartellaPropria, diploma As New diploma
             IO.Directory.CreateDirectory("images")
             IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "images", "peedy.jpg"), "images/peedy.jpg")
-            Dim prima As String() = IO.Directory.GetFiles(CartellaPdf)
+            Dim prima As String() = IO.Directory.CreateDirectory(CartellaPdf).GetFiles().Select(Function(f) f.FullName).ToArray()
             diploma.Show()
             Dopo(Sub() Application.OpenForms.OfType(Of PrintPreviewDialog)().Single().Close())
             diploma.MenuItem2.PerformClick()
