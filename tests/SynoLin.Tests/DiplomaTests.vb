@@ -57,11 +57,11 @@ Public Class DiplomaTests
             Dopo(Sub() Application.OpenForms.Cast(Of Form)().Last().AcceptButton.PerformClick())
             diploma.MenuItem3.PerformClick()
 
-            ' The printer writes the PDF a little after Print returns.
+            ' The printer writes the PDF a little after Print returns; it is whole once it ends with %%EOF.
             Dim nuovi As String() = {}
-            For attesa As Integer = 1 To 100
+            For attesa As Integer = 1 To 300
                 nuovi = IO.Directory.GetFiles(CartellaPdf).Except(prima).ToArray()
-                If nuovi.Length > 0 Then Exit For
+                If nuovi.Length > 0 AndAlso IO.File.ReadAllText(nuovi(0)).TrimEnd().EndsWith("%%EOF") Then Exit For
                 Threading.Thread.Sleep(100)
             Next
             Dim pdftotext As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & nuovi.Single() & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
