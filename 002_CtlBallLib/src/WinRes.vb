@@ -24,11 +24,11 @@ Public Class WinRes
     Public Const SND_RESOURCE As Long = &H40004
     ' name is a resource name
 
-    Declare Auto Function PlaySound Lib "winmm.dll" (ByVal resource As Byte(), ByVal hModule As IntPtr, ByVal dwFlags As Long) As Long
+    Declare Auto Function PlaySound Lib "winmm.dll" (ByVal resource As Byte(), ByVal hModule As IntPtr, ByVal dwFlags As Integer) As Integer
     ''' <summary>
     ''' The lamps use this String overload with SND_FILENAME. Auto picks the ANSI or Unicode entry
     ''' point to match the string marshaling.
     ''' </summary>
-    Declare Auto Function PlaySound Lib "winmm.dll" (ByVal soundName As String, ByVal hModule As IntPtr, ByVal dwFlags As Long) As Long
+    Declare Auto Function PlaySound Lib "winmm.dll" (ByVal soundName As String, ByVal hModule As IntPtr, ByVal dwFlags As Integer) As Integer
 
 End Class

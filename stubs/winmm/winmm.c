@@ -5,7 +5,7 @@
 #include <stdio.h>
 #include <string.h>
 
-long long PlaySound(const char *name, void *module, long long flags)
+int PlaySound(const char *name, void *module, unsigned int flags)
 {
     char path[4096];
     size_t i;
