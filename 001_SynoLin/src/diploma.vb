@@ -69,7 +69,8 @@ Public Class diploma
 
         Dim sizeT As SizeF
         sizeT = bg.MeasureString(text, TextFont)
-        Dim xT As Single = ((PrintWidth) - sizeT.Width) / 2
+        bg.Dispose()
+        Dim xT As Single = PrintX + ((PrintWidth) - sizeT.Width) / 2
         ' The +100 moves the name below the page centre, into the gap between "Si attesta che" at
         ' y 330 and the line at y 490.
         Dim yT As Single = ((PrintHeight - sizeT.Height) / 2) + 100
@@ -109,6 +110,7 @@ Public Class diploma
 
         Next
         bg.DrawString(txt, TextFont, TextBrush1, x, y)
+        bg.Dispose()
 
         ' The PrintPage layout and the swap above rely on landscape. It is set here, so it applies
         ' to both the preview and the print.
@@ -126,11 +128,15 @@ Public Class diploma
         Dim PP As New PrintPreviewDialog()
         ' An exception from the preview is caught and shown as a message, so the form stays open.
         Try
+            ' An earlier preview leaves pdoc with its own controller, which would take this preview's
+            ' pages and leave it empty.
+            pdoc.PrintController = New System.Drawing.Printing.StandardPrintController
             PP.Document = pdoc
             PP.ShowDialog()
         Catch ex As Exception
             MessageBox.Show("An error occurred while trying to load the document for Print Preview. Make sure you currently have access to a printer. A printer must be connected and accessible for Print Preview to work.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
+        PP.Dispose()
     End Sub
 
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click

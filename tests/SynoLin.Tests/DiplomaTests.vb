@@ -52,8 +52,22 @@ Public Class DiplomaTests
             IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "images", "peedy.jpg"), "images/peedy.jpg")
             Dim prima As String() = IO.Directory.CreateDirectory(CartellaPdf).GetFiles().Select(Function(f) f.FullName).ToArray()
             diploma.Show()
-            Dopo(Sub() Application.OpenForms.OfType(Of PrintPreviewDialog)().Single().Close())
-            diploma.MenuItem2.PerformClick()
+            ' Each preview shows the page: white pixels on the grey ground.
+            Dim documento As Printing.PrintDocument = Nothing
+            Dim bianchi As New List(Of Integer)
+            For volta As Integer = 1 To 2
+                Dopo(Sub()
+                         Dim anteprima As PrintPreviewDialog = Application.OpenForms.OfType(Of PrintPreviewDialog)().Single()
+                         documento = anteprima.Document
+                         Using immagine As New Bitmap(anteprima.PrintPreviewControl.Width, anteprima.PrintPreviewControl.Height)
+                             anteprima.PrintPreviewControl.DrawToBitmap(immagine, New Rectangle(Point.Empty, immagine.Size))
+                             bianchi.Add(Enumerable.Range(0, immagine.Width * immagine.Height).Count(Function(i) immagine.GetPixel(i Mod immagine.Width, i \ immagine.Width).ToArgb() = Color.White.ToArgb()))
+                         End Using
+                         anteprima.Close()
+                     End Sub)
+                diploma.MenuItem2.PerformClick()
+            Next
+            Assert.All(bianchi, Sub(n) Assert.NotEqual(0, n))
             Dopo(Sub() Application.OpenForms.Cast(Of Form)().Last().AcceptButton.PerformClick())
             diploma.MenuItem3.PerformClick()
 
@@ -66,6 +80,15 @@ Public Class DiplomaTests
             Next
             Dim pdftotext As Process = Process.Start(New ProcessStartInfo("pdftotext", """" & nuovi.Single() & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
             Assert.Contains("Anna Verdi", pdftotext.StandardOutput.ReadToEnd())
+
+            ' The name is centred between the margins, so its aqua copy is centred on the landscape
+            ' page, whose width is the paper's height. The preview draws one pixel a page unit.
+            Dim controller As New Printing.PreviewPrintController
+            documento.PrintController = controller
+            documento.Print()
+            Dim pagina As Bitmap = controller.GetPreviewPageInfo().Single().Image
+            Dim colonne As Integer() = Enumerable.Range(0, pagina.Width).Where(Function(x) Enumerable.Range(0, pagina.Height).Any(Function(y) pagina.GetPixel(x, y).ToArgb() = Color.Aqua.ToArgb())).ToArray()
+            Assert.InRange((colonne.First() + colonne.Last()) / 2, documento.DefaultPageSettings.PaperSize.Height / 2 - 15, documento.DefaultPageSettings.PaperSize.Height / 2 + 15)
         End Using
     End Sub
 End Class
