@@ -54,20 +54,20 @@ Public Class DiplomaTests
             diploma.Show()
             ' Each preview shows the page: white pixels on the grey ground.
             Dim documento As Printing.PrintDocument = Nothing
-            Dim bianchi As New List(Of Integer)
+            Dim mostrate As New List(Of Boolean)
             For volta As Integer = 1 To 2
                 Dopo(Sub()
                          Dim anteprima As PrintPreviewDialog = Application.OpenForms.OfType(Of PrintPreviewDialog)().Single()
                          documento = anteprima.Document
                          Using immagine As New Bitmap(anteprima.PrintPreviewControl.Width, anteprima.PrintPreviewControl.Height)
                              anteprima.PrintPreviewControl.DrawToBitmap(immagine, New Rectangle(Point.Empty, immagine.Size))
-                             bianchi.Add(Enumerable.Range(0, immagine.Width * immagine.Height).Count(Function(i) immagine.GetPixel(i Mod immagine.Width, i \ immagine.Width).ToArgb() = Color.White.ToArgb()))
+                             mostrate.Add(Enumerable.Range(0, immagine.Width).Any(Function(x) Enumerable.Range(0, immagine.Height).Any(Function(y) immagine.GetPixel(x, y).ToArgb() = Color.White.ToArgb())))
                          End Using
                          anteprima.Close()
                      End Sub)
                 diploma.MenuItem2.PerformClick()
             Next
-            Assert.All(bianchi, Sub(n) Assert.NotEqual(0, n))
+            Assert.Equal({True, True}, mostrate)
             Dopo(Sub() Application.OpenForms.Cast(Of Form)().Last().AcceptButton.PerformClick())
             diploma.MenuItem3.PerformClick()
 
