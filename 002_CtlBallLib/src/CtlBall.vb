@@ -1,6 +1,5 @@
 Partial Public Class CtlBall
     Private SoundFileName As String
-    Private i As Integer
     ''' <summary>
     ''' Index n is the lamp for bit value 2^n (0 is 1, 7 is 128) and matches which picture of each
     ''' pair is visible.
@@ -147,7 +146,6 @@ Partial Public Class CtlBall
     ''' The other handlers follow the same pattern with values 2 to 128.
     ''' </summary>
     Private Sub Acceso0_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Spento0.Click, Acceso0.Click
-        Dim WinRes1 As New WinRes
         SoundFileName = ".\sounds\clic.wav"
         ' Without SND_ASYNC the call returns only after the sound has finished, so the toggle
         ' waits for it. The relative path is resolved against the current working directory.
@@ -166,7 +164,6 @@ Partial Public Class CtlBall
     End Sub
 
     Private Sub Acceso1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Spento1.Click, Acceso1.Click
-        Dim WinRes1 As New WinRes
         SoundFileName = ".\sounds\clic.wav"
         WinRes.PlaySound(SoundFileName, 0, WinRes.SND_NODEFAULT Or WinRes.SND_FILENAME)
         If acceso(1) = True Then
@@ -183,7 +180,6 @@ Partial Public Class CtlBall
     End Sub
 
     Private Sub Acceso2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Spento2.Click, Acceso2.Click
-        Dim WinRes1 As New WinRes
         SoundFileName = ".\sounds\clic.wav"
         WinRes.PlaySound(SoundFileName, 0, WinRes.SND_NODEFAULT Or WinRes.SND_FILENAME)
         If acceso(2) = True Then
@@ -200,7 +196,6 @@ Partial Public Class CtlBall
     End Sub
 
     Private Sub Acceso3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Spento3.Click, Acceso3.Click
-        Dim WinRes1 As New WinRes
         SoundFileName = ".\sounds\clic.wav"
         WinRes.PlaySound(SoundFileName, 0, WinRes.SND_NODEFAULT Or WinRes.SND_FILENAME)
         If acceso(3) = True Then
@@ -217,7 +212,6 @@ Partial Public Class CtlBall
     End Sub
 
     Private Sub Acceso4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Spento4.Click, Acceso4.Click
-        Dim WinRes1 As New WinRes
         SoundFileName = ".\sounds\clic.wav"
         WinRes.PlaySound(SoundFileName, 0, WinRes.SND_NODEFAULT Or WinRes.SND_FILENAME)
         If acceso(4) = True Then
@@ -234,7 +228,6 @@ Partial Public Class CtlBall
     End Sub
 
     Private Sub Acceso5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Spento5.Click, Acceso5.Click
-        Dim WinRes1 As New WinRes
         SoundFileName = ".\sounds\clic.wav"
         WinRes.PlaySound(SoundFileName, 0, WinRes.SND_NODEFAULT Or WinRes.SND_FILENAME)
         If acceso(5) = True Then
@@ -251,7 +244,6 @@ Partial Public Class CtlBall
     End Sub
 
     Private Sub Acceso6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Spento6.Click, Acceso6.Click
-        Dim WinRes1 As New WinRes
         SoundFileName = ".\sounds\clic.wav"
         WinRes.PlaySound(SoundFileName, 0, WinRes.SND_NODEFAULT Or WinRes.SND_FILENAME)
         If acceso(6) = True Then
@@ -268,7 +260,6 @@ Partial Public Class CtlBall
     End Sub
 
     Private Sub Acceso7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Spento7.Click, Acceso7.Click
-        Dim WinRes1 As New WinRes
         SoundFileName = ".\sounds\clic.wav"
         WinRes.PlaySound(SoundFileName, 0, WinRes.SND_NODEFAULT Or WinRes.SND_FILENAME)
         If acceso(7) = True Then
