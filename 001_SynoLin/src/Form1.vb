@@ -67,7 +67,7 @@ Partial Public Class Form1
     Friend WithEvents Button6 As System.Windows.Forms.Button
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents SpegniRosso As System.Windows.Forms.RadioButton
-    Friend WithEvents AccendiRosson5 As System.Windows.Forms.RadioButton
+    Friend WithEvents AccendiRosso As System.Windows.Forms.RadioButton
     Friend WithEvents Pictavolozza As System.Windows.Forms.PictureBox
     Friend WithEvents RedBall As CtlBallLib.CtlBall
     Friend WithEvents redLbl As System.Windows.Forms.Label
@@ -224,7 +224,7 @@ Partial Public Class Form1
         Me.Button6 = New System.Windows.Forms.Button()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.SpegniRosso = New System.Windows.Forms.RadioButton()
-        Me.AccendiRosson5 = New System.Windows.Forms.RadioButton()
+        Me.AccendiRosso = New System.Windows.Forms.RadioButton()
         Me.Pictavolozza = New System.Windows.Forms.PictureBox()
         Me.RedBall = New CtlBallLib.CtlBall()
         Me.redLbl = New System.Windows.Forms.Label()
@@ -761,7 +761,7 @@ Partial Public Class Form1
         '
         'GroupBox3
         '
-        Me.GroupBox3.Controls.AddRange(New System.Windows.Forms.Control() {Me.SpegniRosso, Me.AccendiRosson5})
+        Me.GroupBox3.Controls.AddRange(New System.Windows.Forms.Control() {Me.SpegniRosso, Me.AccendiRosso})
         Me.GroupBox3.Location = New System.Drawing.Point(592, 56)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(128, 80)
@@ -778,12 +778,12 @@ Partial Public Class Form1
         Me.SpegniRosso.TabStop = True
         Me.SpegniRosso.Text = "Spegni"
         '
-        'AccendiRosson5
+        'AccendiRosso
         '
-        Me.AccendiRosson5.Location = New System.Drawing.Point(8, 16)
-        Me.AccendiRosson5.Name = "AccendiRosson5"
-        Me.AccendiRosson5.TabIndex = 0
-        Me.AccendiRosson5.Text = "Accendi"
+        Me.AccendiRosso.Location = New System.Drawing.Point(8, 16)
+        Me.AccendiRosso.Name = "AccendiRosso"
+        Me.AccendiRosso.TabIndex = 0
+        Me.AccendiRosso.Text = "Accendi"
         '
         'Pictavolozza
         '

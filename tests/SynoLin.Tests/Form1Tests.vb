@@ -76,7 +76,7 @@ Public Class Form1Tests
             Clicca(form.RedBall.Spento6)
             Clicca(form.GreenBall.Spento0)
             Clicca(form.BlueBall.Spento1)
-            form.AccendiRosson5.Checked = True
+            form.AccendiRosso.Checked = True
             form.AccendiVerde.Checked = True
             form.AccendiBlu.Checked = True
             form.Button6.PerformClick()
