@@ -70,7 +70,7 @@ Public Class diploma
         Dim sizeT As SizeF
         sizeT = bg.MeasureString(text, TextFont)
         bg.Dispose()
-        Dim xT As Single = PrintX + ((PrintWidth) - sizeT.Width) / 2
+        Dim xT As Single = PrintX + (PrintWidth - sizeT.Width) / 2
         ' The +100 moves the name below the page centre, into the gap between "Si attesta che" at
         ' y 330 and the line at y 490.
         Dim yT As Single = ((PrintHeight - sizeT.Height) / 2) + 100
@@ -96,7 +96,7 @@ Public Class diploma
         Dim TextBrush As Brush = Brushes.Red
         Dim TextBrush1 As Brush = Brushes.Aqua
         Dim TextFont As New Font("Garamond", 48, FontStyle.Regular)
-        Dim txt As String = "" & Nome & ""
+        Dim txt As String = Nome
 
         Dim size As SizeF
         size = bg.MeasureString(txt, TextFont)
@@ -167,7 +167,7 @@ Public Class diploma
         Dim TextBrush As Brush = Brushes.Red
         Dim TextBrush1 As Brush = Brushes.Aqua
         Dim TextFont As New Font("Garamond", 48, FontStyle.Regular)
-        Dim txt As String = "" & Nome & ""
+        Dim txt As String = Nome
 
         Dim size As SizeF
         size = bg.MeasureString(txt, TextFont)
